@@ -171,13 +171,13 @@ Partial Class Form1
         Me.dgvData.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                 Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.dgvData.AutoGenerateColumns = False
-        Me.dgvData.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvData.BackgroundColor = System.Drawing.Color.Black
         Me.dgvData.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.dgvData.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
         Me.dgvData.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
         Me.dgvData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1DataGridViewTextBoxColumn, Me.Column2DataGridViewTextBoxColumn, Me.Column3DataGridViewTextBoxColumn, Me.Column4DataGridViewTextBoxColumn, Me.Column5DataGridViewTextBoxColumn, Me.Column6DataGridViewTextBoxColumn, Me.Column7DataGridViewTextBoxColumn, Me.Column8DataGridViewTextBoxColumn, Me.Column9DataGridViewTextBoxColumn, Me.Column10DataGridViewTextBoxColumn, Me.Column11DataGridViewTextBoxColumn, Me.Column12DataGridViewTextBoxColumn})
+        Me.dgvData.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvData.DataMember = "tbl_data"
         Me.dgvData.DataSource = Me.DataSet1
         Me.dgvData.GridColor = System.Drawing.SystemColors.ActiveCaption
