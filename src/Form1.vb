@@ -14,8 +14,9 @@ Public Class Form1
         End With
     End Sub
 
-    Private Sub btnConvert_Click(sender As Object, e As EventArgs) Handles btnRead.Click
+    Private Sub btnConvert_Click(sender As Object, e As EventArgs) Handles btnRead.Click, Button2.Click
         dgvData.Enabled = False
+        dgvData.AllowUserToAddRows = False
         btnBrowse.Enabled = False
         btnRead.Enabled = False
         btnSave.Enabled = False
@@ -85,6 +86,7 @@ Public Class Form1
         Loop
         sr.Close()
         dgvData.Enabled = True
+        dgvData.AllowUserToAddRows = True
         btnBrowse.Enabled = True
         btnRead.Enabled = True
         btnSave.Enabled = True
