@@ -229,6 +229,7 @@ Public Class Form1
     End Function
 
     Private Sub cmdSync_Click(sender As Object, e As EventArgs) Handles cmdSync.Click
+        rtxtInputEditor.Text = SaveToFile(Directory.GetCurrentDirectory() & "\Output.txt")
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -274,7 +275,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdSaveEditor_Click(sender As Object, e As EventArgs) Handles cmdSaveEditor.Click
+    Private Sub cmdSaveEditor_Click(sender As Object, e As EventArgs) Handles cmdSaveEditor.Click, Button3.Click
         ' Saving as plain text drops the keyword colours.
         rtxtInputEditor.SaveFile(txtInputPath.Text, RichTextBoxStreamType.PlainText)
     End Sub
