@@ -1,0 +1,126 @@
+' Each test works a shown Form1 through its own buttons, in a folder of its own that is the
+' current folder, as Form1_Load expects. Paths with backslashes need MONO_IOMAP=all under Mono.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly form As Form1
+
+    Public Sub New()
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        form = New Form1()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(folder, True)
+    End Sub
+
+    Private ReadOnly Property InputFile As String
+        Get
+            Return Path.Combine(folder, "input.aem")
+        End Get
+    End Property
+
+    Private Function GridRows() As List(Of String)
+        Dim rows As New List(Of String)
+        For Each row As DataGridViewRow In form.dgvData.Rows
+            If Not row.IsNewRow Then
+                rows.Add(String.Join("|", row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString())))
+            End If
+        Next
+        Return rows
+    End Function
+
+    Private Function ColourOf(text As String) As Integer
+        form.rtxtInputEditor.Select(form.rtxtInputEditor.Text.IndexOf(text), 1)
+        Return form.rtxtInputEditor.SelectionColor.ToArgb()
+    End Function
+
+    <Fact>
+    Public Sub Start_FillsInputAndEnginePathsFromTheCurrentFolder()
+        Assert.Equal(folder & "\input.aem", form.txtInputPath.Text)
+        Assert.Equal(folder & "\AEM-Galdarex.exe", form.txtAEMEngineLocation.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Load_ShowsTheFileAndColoursKeywords()
+        File.WriteAllText(InputFile, "GEOMETRY" & vbLf & "MATDEF 1" & vbLf & "plain")
+        form.cmdLoad.PerformClick()
+
+        Assert.Equal("GEOMETRY" & vbLf & "MATDEF 1" & vbLf & "plain", form.rtxtInputEditor.Text)
+        Assert.Equal(Color.Red.ToArgb(), ColourOf("GEOMETRY"))
+        Assert.Equal(Color.Red.ToArgb(), ColourOf("MAT"))
+        Assert.Equal(Color.White.ToArgb(), ColourOf("plain"))
+    End Sub
+
+    <Theory>
+    <InlineData("cmdSaveEditor")>
+    <InlineData("Button3")>
+    Public Sub SaveEditor_WritesTheEditorTextToTheInputFile(button As String)
+        form.rtxtInputEditor.Text = "GEOMETRY edited"
+        CType(form.Controls(button), Button).PerformClick()
+        Assert.Equal("GEOMETRY edited", File.ReadAllText(InputFile).TrimEnd())
+    End Sub
+
+    ' Sync is the one button that runs SaveToFile without opening Output.txt afterwards, which
+    ' Mono can't do (btnSave_Click then shows a MessageBox).
+    <Fact>
+    Public Sub Sync_SavesTheGridToOutputAndPutsItInTheEditor()
+        File.WriteAllText(InputFile, "A" & vbTab & "B" & vbTab & "C" & vbLf & "D" & vbLf)
+        form.btnRead.PerformClick()
+        form.dgvData.Rows(1).Cells(0).Value = "changed"
+        form.dgvData.Rows(0).Cells(1).Value = DBNull.Value
+
+        form.cmdSync.PerformClick()
+
+        Assert.Equal("A" & vbTab & "C" & vbLf & "changed" & vbLf, form.rtxtInputEditor.Text.Replace(vbCr, ""))
+        Assert.Equal({"A" & vbTab & "C", "changed", "end of statement"}, File.ReadAllLines(Path.Combine(folder, "Output.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub Read_SplitsLinesByTheRulesAndKeepsGridAndTableInStep()
+        File.WriteAllLines(InputFile, {
+            "A" & vbTab & "B  C" & vbTab & vbTab & "D",
+            "keyword with spaces",
+            "",
+            " " & vbTab & "  ",
+            "end of statement",
+            String.Join(vbTab, Enumerable.Range(1, 13)),
+            "E" & vbTab & "F"})
+
+        form.btnRead.PerformClick()
+        form.btnRead.PerformClick()
+
+        Assert.Equal({"A|B|C|D||||||||", "keyword with spaces|||||||||||", "E|F||||||||||"}, GridRows())
+        Assert.Equal(3, form.tbl_data.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Refresh_ReadsTheChangedFileAgain()
+        File.WriteAllText(InputFile, "old")
+        form.btnRead.PerformClick()
+        File.WriteAllText(InputFile, "new" & vbTab & "1")
+
+        form.Button2.PerformClick()
+
+        Assert.Equal({"new|1||||||||||"}, GridRows())
+    End Sub
+
+    ' Needs stubs/ on PATH for its cmd.exe, as the README's test command sets it.
+    <Fact>
+    Public Sub Run_StartsTheEngineThroughCmdInTheEngineFolderAndWaits()
+        Dim engineFolder As String = Directory.CreateDirectory(Path.Combine(folder, "engine")).FullName
+        Dim engine As String = Path.Combine(engineFolder, "engine.exe")
+        File.WriteAllText(engine, "#!/bin/sh" & vbLf & "sleep 1" & vbLf & "echo ran > ran.txt" & vbLf)
+        Process.Start("chmod", "+x " & engine).WaitForExit()
+        form.txtAEMEngineLocation.Text = engine
+
+        form.cmdRun.PerformClick()
+
+        Assert.True(File.Exists(Path.Combine(engineFolder, "ran.txt")))
+    End Sub
+End Class
