@@ -25,66 +25,71 @@ Public Class Form1
         Dim line As String = Nothing
         Dim dr As DataRow
 
-        sr = System.IO.File.OpenText(txtInputPath.Text)
+        Try
+            sr = System.IO.File.OpenText(txtInputPath.Text)
 
-        tbl_data.Clear()
+            tbl_data.Clear()
 
-        Do While (sr.Peek() <> -1)
-            Try
-                Dim extractCount As Integer = 1
+            Do While (sr.Peek() <> -1)
+                Try
+                    Dim extractCount As Integer = 1
 
-                line = sr.ReadLine()
+                    line = sr.ReadLine()
 
-                ' Lines starting with "end of statement" are skipped, so the trailer that
-                ' SaveToFile writes is not read back as a row.
-                If line.StartsWith("end of statement") Or String.IsNullOrEmpty(line) Then
-                    Continue Do
-                End If
+                    ' Lines starting with "end of statement" are skipped, so the trailer that
+                    ' SaveToFile writes is not read back as a row.
+                    If line.StartsWith("end of statement") Or String.IsNullOrEmpty(line) Then
+                        Continue Do
+                    End If
 
-                dr = tbl_data.NewRow()
+                    dr = tbl_data.NewRow()
 
-                Dim count As Integer = 0
+                    Dim count As Integer = 0
 
-                ' Values are split on tabs, then on spaces, and empty pieces are dropped. For
-                ' example, "A<tab>B C<tab><tab>D" fills Column1..Column4 with A, B, C, D.
-                If (line.Contains(vbTab)) Then
-                    Dim records = line.Split(vbTab)
-                    extractCount = records.Length()
+                    ' Values are split on tabs, then on spaces, and empty pieces are dropped. For
+                    ' example, "A<tab>B C<tab><tab>D" fills Column1..Column4 with A, B, C, D.
+                    If (line.Contains(vbTab)) Then
+                        Dim records = line.Split(vbTab)
+                        extractCount = records.Length()
 
-                    For i As Integer = 0 To extractCount - 1
-                        If Not (String.IsNullOrEmpty(records(i))) Then
-                            If (records(i).Contains(" ")) Then
-                                Dim splitWithSpace = records(i).Split(" ")
+                        For i As Integer = 0 To extractCount - 1
+                            If Not (String.IsNullOrEmpty(records(i))) Then
+                                If (records(i).Contains(" ")) Then
+                                    Dim splitWithSpace = records(i).Split(" ")
 
-                                For splitCount As Integer = 0 To splitWithSpace.Length() - 1
-                                    If Not (String.IsNullOrEmpty(splitWithSpace(splitCount))) Then
-                                        ' The table has 12 columns. The 13th value of a line
-                                        ' throws, and the empty Catch then drops the whole line.
-                                        dr(count) = splitWithSpace(splitCount)
-                                        count += 1
-                                    End If
-                                Next
-                            Else
-                                dr(count) = records(i)
-                                count += 1
+                                    For splitCount As Integer = 0 To splitWithSpace.Length() - 1
+                                        If Not (String.IsNullOrEmpty(splitWithSpace(splitCount))) Then
+                                            ' The table has 12 columns. The 13th value of a line
+                                            ' throws, and the Catch then drops the whole line and shows it.
+                                            dr(count) = splitWithSpace(splitCount)
+                                            count += 1
+                                        End If
+                                    Next
+                                Else
+                                    dr(count) = records(i)
+                                    count += 1
+                                End If
                             End If
-                        End If
-                    Next
-                Else
-                    ' A line without a tab goes whole into the first column, spaces included.
-                    dr(0) = line
-                    count += 1
-                End If
+                        Next
+                    Else
+                        ' A line without a tab goes whole into the first column, spaces included.
+                        dr(0) = line
+                        count += 1
+                    End If
 
-                ' A line of only tabs or spaces gives count 0 and adds no row.
-                If (count > 0) Then
-                    tbl_data.Rows.Add(dr)
-                End If
+                    ' A line of only tabs or spaces gives count 0 and adds no row.
+                    If (count > 0) Then
+                        tbl_data.Rows.Add(dr)
+                    End If
 
-            Catch ex As Exception
-            End Try
-        Loop
-        sr.Close()
+                Catch ex As Exception
+                    MessageBox.Show(line & vbNewLine & ex.Message)
+                End Try
+            Loop
+            sr.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         dgvData.Enabled = True
         dgvData.AllowUserToAddRows = True
         btnBrowse.Enabled = True

@@ -40,6 +40,25 @@ Public Class Form1Tests
         Return form.rtxtInputEditor.SelectionColor.ToArgb()
     End Function
 
+    ' Clicks the button and closes each message box that it shows; returns how many it showed.
+    Private Function ClickClosingMessages(button As Button) As Integer
+        Dim closed As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                       closed.Add(box)
+                                       box.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            button.PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
+        Return closed.Count
+    End Function
+
     <Fact>
     Public Sub Start_FillsInputAndEnginePathsFromTheCurrentFolder()
         Assert.Equal(folder & "\input.aem", form.txtInputPath.Text)
@@ -92,11 +111,18 @@ Public Class Form1Tests
             String.Join(vbTab, Enumerable.Range(1, 13)),
             "E" & vbTab & "F"})
 
-        form.btnRead.PerformClick()
-        form.btnRead.PerformClick()
+        ' The line of 13 values is dropped and shown, on each read.
+        Assert.Equal(1, ClickClosingMessages(form.btnRead))
+        Assert.Equal(1, ClickClosingMessages(form.btnRead))
 
         Assert.Equal({"A|B|C|D||||||||", "keyword with spaces|||||||||||", "E|F||||||||||"}, GridRows())
         Assert.Equal(3, form.tbl_data.Rows.Count)
+
+        ' A missing file is shown, and leaves the grid as it was and the buttons enabled.
+        form.txtInputPath.Text = Path.Combine(folder, "missing.aem")
+        Assert.Equal(1, ClickClosingMessages(form.btnRead))
+        Assert.Equal(3, GridRows().Count)
+        Assert.True(form.btnRead.Enabled And form.btnSave.Enabled And form.dgvData.Enabled)
     End Sub
 
     <Fact>
