@@ -156,48 +156,52 @@ Public Class Form1
 
     Private Sub cmdLoad_Click(sender As Object, e As EventArgs) Handles cmdLoad.Click
         Dim fileName As String = txtInputPath.Text
-        Dim fContent As String = My.Computer.FileSystem.ReadAllText(txtInputPath.Text)
+        Try
+            Dim fContent As String = My.Computer.FileSystem.ReadAllText(txtInputPath.Text)
 
-        rtxtInputEditor.Text = fContent
-        ' All text is set white before the keyword passes, so only matches get another colour.
-        rtxtInputEditor.ForeColor = Color.White
+            rtxtInputEditor.Text = fContent
+            ' All text is set white before the keyword passes, so only matches get another colour.
+            rtxtInputEditor.ForeColor = Color.White
 
-        ' Matches are substrings, so later calls recolour words that contain earlier ones. MATDEF
-        ' and MATASSIGN come after MAT to end up Red, so keep longer keywords after the shorter
-        ' ones they contain.
-        SetKeywordColors("GEOMETRY", Color.Red)
-        SetKeywordColors("DSIZE", Color.LightPink)
-        SetKeywordColors("COORD", Color.LightPink)
-        SetKeywordColors("MAT", Color.LightPink)
-        SetKeywordColors("MATDEF", Color.Red)
-        SetKeywordColors("PARAMS", Color.Red)
-        SetKeywordColors("PLANESTATE", Color.LightPink)
-        SetKeywordColors("GEOMRES", Color.LightPink)
-        SetKeywordColors("SCALE", Color.LightPink)
-        SetKeywordColors("ECHO", Color.LightPink)
-        SetKeywordColors("NUMDAMP", Color.LightPink)
-        SetKeywordColors("WRITEOUT", Color.LightPink)
-        SetKeywordColors("POISONEFFECT", Color.LightPink)
-        SetKeywordColors("ELEMENTMEASURE", Color.LightPink)
-        SetKeywordColors("SET", Color.Green)
-        SetKeywordColors("OFF", Color.DimGray)
-        SetKeywordColors("MATASSIGN", Color.Red)
-        SetKeywordColors("MAS", Color.LightPink)
-        SetKeywordColors("BOUNDARYASSIGN", Color.Red)
-        SetKeywordColors("BC", Color.LightPink)
-        SetKeywordColors("REBAR", Color.Red)
-        SetKeywordColors("STEELFAIL", Color.LightPink)
-        SetKeywordColors("STEEL", Color.LightPink)
-        SetKeywordColors("LOADDEF", Color.Red)
-        SetKeywordColors("NLOADCASES", Color.LightPink)
-        SetKeywordColors("LDTYPE", Color.LightPink)
-        SetKeywordColors("DSTYPE", Color.LightPink)
-        SetKeywordColors("NINC", Color.LightPink)
-        SetKeywordColors("NUNLOT", Color.LightPink)
-        SetKeywordColors("SELFWGT", Color.LightPink)
-        SetKeywordColors("DISPMAX", Color.LightPink)
-        SetKeywordColors("DRAWSECT", Color.LightPink)
-        SetKeywordColors("LOADASSIGN", Color.Red)
+            ' Matches are substrings, so later calls recolour words that contain earlier ones. MATDEF
+            ' and MATASSIGN come after MAT to end up Red, so keep longer keywords after the shorter
+            ' ones they contain.
+            SetKeywordColors("GEOMETRY", Color.Red)
+            SetKeywordColors("DSIZE", Color.LightPink)
+            SetKeywordColors("COORD", Color.LightPink)
+            SetKeywordColors("MAT", Color.LightPink)
+            SetKeywordColors("MATDEF", Color.Red)
+            SetKeywordColors("PARAMS", Color.Red)
+            SetKeywordColors("PLANESTATE", Color.LightPink)
+            SetKeywordColors("GEOMRES", Color.LightPink)
+            SetKeywordColors("SCALE", Color.LightPink)
+            SetKeywordColors("ECHO", Color.LightPink)
+            SetKeywordColors("NUMDAMP", Color.LightPink)
+            SetKeywordColors("WRITEOUT", Color.LightPink)
+            SetKeywordColors("POISONEFFECT", Color.LightPink)
+            SetKeywordColors("ELEMENTMEASURE", Color.LightPink)
+            SetKeywordColors("SET", Color.Green)
+            SetKeywordColors("OFF", Color.DimGray)
+            SetKeywordColors("MATASSIGN", Color.Red)
+            SetKeywordColors("MAS", Color.LightPink)
+            SetKeywordColors("BOUNDARYASSIGN", Color.Red)
+            SetKeywordColors("BC", Color.LightPink)
+            SetKeywordColors("REBAR", Color.Red)
+            SetKeywordColors("STEELFAIL", Color.LightPink)
+            SetKeywordColors("STEEL", Color.LightPink)
+            SetKeywordColors("LOADDEF", Color.Red)
+            SetKeywordColors("NLOADCASES", Color.LightPink)
+            SetKeywordColors("LDTYPE", Color.LightPink)
+            SetKeywordColors("DSTYPE", Color.LightPink)
+            SetKeywordColors("NINC", Color.LightPink)
+            SetKeywordColors("NUNLOT", Color.LightPink)
+            SetKeywordColors("SELFWGT", Color.LightPink)
+            SetKeywordColors("DISPMAX", Color.LightPink)
+            SetKeywordColors("DRAWSECT", Color.LightPink)
+            SetKeywordColors("LOADASSIGN", Color.Red)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -282,6 +286,10 @@ Public Class Form1
 
     Private Sub cmdSaveEditor_Click(sender As Object, e As EventArgs) Handles cmdSaveEditor.Click, Button3.Click
         ' Saving as plain text drops the keyword colours.
-        rtxtInputEditor.SaveFile(txtInputPath.Text, RichTextBoxStreamType.PlainText)
+        Try
+            rtxtInputEditor.SaveFile(txtInputPath.Text, RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 End Class

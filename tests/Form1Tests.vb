@@ -74,6 +74,11 @@ Public Class Form1Tests
         Assert.Equal(Color.Red.ToArgb(), ColourOf("GEOMETRY"))
         Assert.Equal(Color.Red.ToArgb(), ColourOf("MAT"))
         Assert.Equal(Color.White.ToArgb(), ColourOf("plain"))
+
+        ' A missing file is shown and leaves the editor as it was.
+        form.txtInputPath.Text = Path.Combine(folder, "missing.aem")
+        Assert.Equal(1, ClickClosingMessages(form.cmdLoad))
+        Assert.StartsWith("GEOMETRY", form.rtxtInputEditor.Text)
     End Sub
 
     <Theory>
@@ -83,6 +88,10 @@ Public Class Form1Tests
         form.rtxtInputEditor.Text = "GEOMETRY edited"
         CType(form.Controls(button), Button).PerformClick()
         Assert.Equal("GEOMETRY edited", File.ReadAllText(InputFile).TrimEnd())
+
+        ' A file that can't be written, in a missing folder, is shown.
+        form.txtInputPath.Text = Path.Combine(folder, "missing", "input.aem")
+        Assert.Equal(1, ClickClosingMessages(CType(form.Controls(button), Button)))
     End Sub
 
     ' Sync is the one button that runs SaveToFile without opening Output.txt afterwards, which
