@@ -60,14 +60,14 @@ Partial Class Form1
         Me.cmdLoad = New System.Windows.Forms.Button()
         Me.cmdSync = New System.Windows.Forms.Button()
         Me.rtxtInputEditor = New System.Windows.Forms.RichTextBox()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnRefresh = New System.Windows.Forms.Button()
+        Me.btnBrowseEngine = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtAEMEngineLocation = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.cmdRun = New System.Windows.Forms.Button()
         Me.cmdSaveEditor = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.cmdSaveEditorBySync = New System.Windows.Forms.Button()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbl_data, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dgvData, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -355,24 +355,24 @@ Partial Class Form1
         Me.rtxtInputEditor.TabIndex = 13
         Me.rtxtInputEditor.Text = ""
         '
-        'Button2
+        'btnRefresh
         '
-        Me.Button2.Location = New System.Drawing.Point(1196, 123)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(89, 23)
-        Me.Button2.TabIndex = 14
-        Me.Button2.Text = "Refresh"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnRefresh.Location = New System.Drawing.Point(1196, 123)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(89, 23)
+        Me.btnRefresh.TabIndex = 14
+        Me.btnRefresh.Text = "Refresh"
+        Me.btnRefresh.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnBrowseEngine
         '
-        Me.Button1.Font = New System.Drawing.Font("Consolas", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(230, 42)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 15
-        Me.Button1.Text = "Browse"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnBrowseEngine.Font = New System.Drawing.Font("Consolas", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBrowseEngine.Location = New System.Drawing.Point(230, 42)
+        Me.btnBrowseEngine.Name = "btnBrowseEngine"
+        Me.btnBrowseEngine.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowseEngine.TabIndex = 15
+        Me.btnBrowseEngine.Text = "Browse"
+        Me.btnBrowseEngine.UseVisualStyleBackColor = True
         '
         'Label3
         '
@@ -422,15 +422,15 @@ Partial Class Form1
         Me.cmdSaveEditor.Text = "Save Editor"
         Me.cmdSaveEditor.UseVisualStyleBackColor = True
         '
-        'Button3
+        'cmdSaveEditorBySync
         '
-        Me.Button3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button3.Location = New System.Drawing.Point(970, 192)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(91, 42)
-        Me.Button3.TabIndex = 21
-        Me.Button3.Text = "Save Editor"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.cmdSaveEditorBySync.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmdSaveEditorBySync.Location = New System.Drawing.Point(970, 192)
+        Me.cmdSaveEditorBySync.Name = "cmdSaveEditorBySync"
+        Me.cmdSaveEditorBySync.Size = New System.Drawing.Size(91, 42)
+        Me.cmdSaveEditorBySync.TabIndex = 21
+        Me.cmdSaveEditorBySync.Text = "Save Editor"
+        Me.cmdSaveEditorBySync.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -441,14 +441,14 @@ Partial Class Form1
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.AppWorkspace
         Me.ClientSize = New System.Drawing.Size(1092, 1114)
-        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.cmdSaveEditorBySync)
         Me.Controls.Add(Me.cmdSaveEditor)
         Me.Controls.Add(Me.cmdRun)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.txtAEMEngineLocation)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnBrowseEngine)
+        Me.Controls.Add(Me.btnRefresh)
         Me.Controls.Add(Me.rtxtInputEditor)
         Me.Controls.Add(Me.cmdSync)
         Me.Controls.Add(Me.cmdLoad)
@@ -507,12 +507,12 @@ Partial Class Form1
     Friend WithEvents cmdLoad As Button
     Friend WithEvents cmdSync As Button
     Friend WithEvents rtxtInputEditor As RichTextBox
-    Friend WithEvents Button2 As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btnRefresh As Button
+    Friend WithEvents btnBrowseEngine As Button
     Friend WithEvents Label3 As Label
     Friend WithEvents txtAEMEngineLocation As TextBox
     Friend WithEvents Label4 As Label
     Friend WithEvents cmdRun As Button
     Friend WithEvents cmdSaveEditor As Button
-    Friend WithEvents Button3 As Button
+    Friend WithEvents cmdSaveEditorBySync As Button
 End Class

@@ -14,7 +14,7 @@ Public Class Form1
         End With
     End Sub
 
-    Private Sub btnConvert_Click(sender As Object, e As EventArgs) Handles btnRead.Click, Button2.Click
+    Private Sub btnRead_Click(sender As Object, e As EventArgs) Handles btnRead.Click, btnRefresh.Click
         dgvData.Enabled = False
         dgvData.AllowUserToAddRows = False
         btnBrowse.Enabled = False
@@ -241,7 +241,7 @@ Public Class Form1
         rtxtInputEditor.Text = SaveToFile(Directory.GetCurrentDirectory() & "\Output.txt")
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnBrowseEngine_Click(sender As Object, e As EventArgs) Handles btnBrowseEngine.Click
         Dim browseInputFileDialog As New OpenFileDialog
 
         With browseInputFileDialog
@@ -284,7 +284,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdSaveEditor_Click(sender As Object, e As EventArgs) Handles cmdSaveEditor.Click, Button3.Click
+    Private Sub cmdSaveEditor_Click(sender As Object, e As EventArgs) Handles cmdSaveEditor.Click, cmdSaveEditorBySync.Click
         ' Saving as plain text drops the keyword colours.
         Try
             rtxtInputEditor.SaveFile(txtInputPath.Text, RichTextBoxStreamType.PlainText)

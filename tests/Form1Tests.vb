@@ -83,7 +83,7 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("cmdSaveEditor")>
-    <InlineData("Button3")>
+    <InlineData("cmdSaveEditorBySync")>
     Public Sub SaveEditor_WritesTheEditorTextToTheInputFile(button As String)
         form.rtxtInputEditor.Text = "GEOMETRY edited"
         CType(form.Controls(button), Button).PerformClick()
@@ -140,7 +140,7 @@ Public Class Form1Tests
         form.btnRead.PerformClick()
         File.WriteAllText(InputFile, "new" & vbTab & "1")
 
-        form.Button2.PerformClick()
+        form.btnRefresh.PerformClick()
 
         Assert.Equal({"new|1||||||||||"}, GridRows())
     End Sub
