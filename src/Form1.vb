@@ -209,33 +209,31 @@ Public Class Form1
         txtAEMEngineLocation.Text = CurDir() & "\AEM-Galdarex.exe"
     End Sub
 
-    Function SetKeywordColors(ByVal word As String, ByVal color As Color) As Integer
-        Dim startIndex As Integer
+    Sub SetKeywordColors(ByVal word As String, ByVal color As Color)
         Dim findIndex As Integer
-        Dim temp As Integer
+        Dim originalSelectionStart As Integer
 
-        startIndex = 0
         If rtxtInputEditor.Text.Contains(word) Then
             findIndex = -1
 
 
-            temp = rtxtInputEditor.SelectionStart 'Save the original selection
+            originalSelectionStart = rtxtInputEditor.SelectionStart 'Save the original selection
 
             Do
                 ' Each search starts one character past the last hit, so overlapping matches are
                 ' found too.
                 findIndex = rtxtInputEditor.Text.IndexOf(word, findIndex + 1)
                 If findIndex = -1 Then Exit Do
-                rtxtInputEditor.Select(findIndex + startIndex, word.Length) 'Select the word to be colored
+                rtxtInputEditor.Select(findIndex, word.Length) 'Select the word to be colored
                 rtxtInputEditor.SelectionColor = color 'Color the selection
                 ' The caret is put back so colouring does not move it. Text typed there afterwards
                 ' gets the colour set below.
-                rtxtInputEditor.Select(temp, 0) 'Don't select anything
+                rtxtInputEditor.Select(originalSelectionStart, 0) 'Don't select anything
                 rtxtInputEditor.SelectionColor = Color.Black
 
             Loop
         End If
-    End Function
+    End Sub
 
     Private Sub cmdSync_Click(sender As Object, e As EventArgs) Handles cmdSync.Click
         rtxtInputEditor.Text = SaveToFile(Directory.GetCurrentDirectory() & "\Output.txt")
