@@ -133,13 +133,12 @@ Public Class Form1
         btnBrowse.Enabled = False
         btnRead.Enabled = False
         btnSave.Enabled = False
-        Dim data As String
         ' A count of 1 is only the new-row placeholder.
         If (dgvData.Rows.Count() > 1) Then
             Try
                 ' Output.txt in the current directory is overwritten and then opened with its
                 ' associated program.
-                data = SaveToFile(Directory.GetCurrentDirectory() & "\Output.txt")
+                SaveToFile(Directory.GetCurrentDirectory() & "\Output.txt")
                 Process.Start(Directory.GetCurrentDirectory() & "\Output.txt")
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -155,7 +154,6 @@ Public Class Form1
     End Sub
 
     Private Sub cmdLoad_Click(sender As Object, e As EventArgs) Handles cmdLoad.Click
-        Dim fileName As String = txtInputPath.Text
         Try
             Dim fContent As String = My.Computer.FileSystem.ReadAllText(txtInputPath.Text)
 
